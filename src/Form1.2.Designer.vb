@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 程序ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 退出程序ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 超级模版ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DedecmsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 仿站学习ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Qq交流群ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 学习视频ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 常用工具ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 记事本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 代码辅助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助中心ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 软件帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 版权声明ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 意见反馈ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 软件升级ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 软件官网ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 作者博客ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents VIP培训ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 菜单1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton90 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton88 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton89 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton87 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents RadioButton93 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton86 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton85 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton78 As System.Windows.Forms.RadioButton
+End Class
