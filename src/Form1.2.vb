@@ -1,6 +1,11 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim mk1row, mk2title, mk3id, mk4len, mk5pid, mk6picw, mk7pich, mk8day, mk9diy, mk10oder As String
+    Dim mknavtypeid, mknavid, mknavreid, mktypeid, mknavstyle As String
+    Dim mkctext, mkcrow, mkctype, mklist, mkp As String
+    Dim mkindex, mkpre, mkpageno, mknext, mkend, mkoption, mkinfo, mklistsize As String
+
     ''' <summary>
     ''' Each RadioButton handler replaces the whole of RichTextBox1 with one fixed piece of text.
     ''' Nothing is appended, so only the last change shows. CheckedChanged fires when a button

@@ -1,0 +1,3 @@
+Public Class arclist
+
+End Class

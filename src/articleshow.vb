@@ -1,0 +1,3 @@
+Public Class articleshow
+
+End Class

@@ -1,0 +1,3 @@
+Public Class flag
+
+End Class

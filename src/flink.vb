@@ -1,0 +1,3 @@
+Public Class flink
+
+End Class

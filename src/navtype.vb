@@ -1,0 +1,3 @@
+Public Class navtype
+
+End Class

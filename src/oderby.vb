@@ -1,0 +1,3 @@
+Public Class oderby
+
+End Class

@@ -1,0 +1,3 @@
+Public Class pges
+
+End Class

@@ -1,0 +1,3 @@
+Public Class search
+
+End Class

@@ -1,0 +1,139 @@
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly main As Form1 = MainWindow()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+    Private Function Named(ByVal name As String) As Object
+        Return GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheMainWindowWithItsSixTabs()
+        CloseAll()
+        Dim start As New Global.monkey_tools.My.MyApplication()
+        Dim hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        start.GetType().GetMethod("OnCreateMainForm", hidden).Invoke(start, Nothing)
+        Dim shown As Form1 = Assert.IsType(Of Form1)(start.GetType().GetProperty("MainForm", hidden).GetValue(start))
+        shown.Show()
+        Assert.Equal({"首页标签", "列表页标签", "内容页标签", "系统标签", "搜索页标签", "留言板标签"}.OrderBy(Function(t) t),
+                     shown.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).OrderBy(Function(t) t))
+    End Sub
+
+    <Theory>
+    <InlineData("RadioButton61", "[field:pubdate function=""MyDate('m-d',@me)""/]")>
+    <InlineData("RadioButton47", "[field:softrank function='GetRankStar(@me)'/]")>
+    <InlineData("RadioButton8", "{dede:field.pubdate function=""GetDateMk('@me')""/}")>
+    <InlineData("RadioButton80", "{dede:include filename=""head.htm""/}")>
+    <InlineData("RadioButton73", "[field:stime/]")>
+    Public Sub FixedTagRadioButtonWritesItsTag(ByVal button As String, ByVal tag As String)
+        Press(main, Named(button))
+        Assert.Equal(tag, main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ArclistBuilderJoinsFilledBoxesAndKeepsTheSpacesOfEmptyOnes()
+        main.TextBox1.Text = "10"
+        main.TextBox3.Text = "30"
+        Press(main, main.Button3)
+        Assert.Equal("{dede:arclist row='10' titlelen='30'        }", main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ChannelBuilderAddsCurrentStyleOnlyWhenItsBoxIsTicked()
+        Press(main, main.Button7)
+        Assert.Equal("{dede:channel       }", main.RichTextBox1.Text)
+        main.TextBox12.Text = "8"
+        main.CheckBox1.Checked = True
+        Press(main, main.Button7)
+        Assert.Equal("{dede:channel row='8'     currentstyle=""<li><a href='~typelink~' class='thisclass'>~typename~</a> </li>"" }", main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FlinkBuilderWritesTheWholeBlock()
+        main.TextBox18.Text = "20"
+        main.TextBox19.Text = "10"
+        main.TextBox17.Text = "text"
+        Press(main, main.Button5)
+        Assert.Equal("{dede:flink titlelen='20' row='10' type='text'} [field:link /] {/dede:flink}", main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ListBuildersWritePagesizeOrPerpage()
+        main.TextBox16.Text = "10"
+        Press(main, main.Button14)
+        Assert.Equal("{dede:list pagesize ='10'}", main.RichTextBox1.Text)
+        main.TextBox13.Text = "12"
+        Press(main, main.Button18)
+        Assert.Equal("{dede:list perpage='12'}", main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PagelistBuilderListsTickedItemsInItsOwnOrder()
+        main.CheckBox2.Checked = True
+        main.CheckBox6.Checked = True
+        main.CheckBox3.Checked = True
+        main.TextBox7.Text = "5"
+        Press(main, main.Button9)
+        Assert.Equal("{dede:pagelist listitem=""index,next,info"" listsize=""5""/}", main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CopyPutsTheTagOnTheClipboard()
+        Press(main, main.RadioButton73)
+        Assert.Equal({"Monkey提示"}, Answering(Sub() Press(main, main.Button1)))
+        Assert.Equal("[field:stime/]", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub CopyWithAnEmptyBoxOnlyWarns()
+        Clipboard.SetText("before")
+        main.RichTextBox1.Text = ""
+        Assert.Equal({"Monkey提示"}, Answering(Sub() Press(main, main.Button1)))
+        Assert.Equal("before", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub ResetClearsTheBoxes()
+        main.TextBox1.Text = "10"
+        main.ComboBox1.Text = "new"
+        main.RichTextBox1.Text = "{/dede:list}"
+        Press(main, main.Button12)
+        Assert.Equal("", main.TextBox1.Text & main.ComboBox1.Text & main.RichTextBox1.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("Button4", "flag 的属性值")>
+    <InlineData("Button6", "orderby 的属性值")>
+    <InlineData("Button11", "导航类型属性值")>
+    <InlineData("Button13", "type 的属性")>
+    <InlineData("Button17", "分页标签说明")>
+    <InlineData("Button2", "搜索页效果展示")>
+    <InlineData("Button8", "文章列表效果展示")>
+    <InlineData("Button10", "分页符效果图")>
+    <InlineData("Button15", "文章列表页效果展示")>
+    <InlineData("Button16", "软件列表页效果展示")>
+    Public Sub ButtonOpensItsWindow(ByVal button As String, ByVal title As String)
+        Press(main, Named(button))
+        Assert.Equal(title, OtherWindows().Single().Text)
+    End Sub
+
+    <Theory>
+    <InlineData("版权声明ToolStripMenuItem", "版权声明")>
+    <InlineData("学习视频ToolStripMenuItem", "学习视频")>
+    <InlineData("Qq交流群ToolStripMenuItem", "qq交流群")>
+    <InlineData("软件升级ToolStripMenuItem", "软件升级")>
+    Public Sub MenuOpensItsWindow(ByVal item As String, ByVal title As String)
+        Named(item).PerformClick()
+        Assert.Equal(title, OtherWindows().Single().Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheMainWindow()
+        main.退出程序ToolStripMenuItem.PerformClick()
+        Assert.True(main.IsDisposed)
+    End Sub
+End Class
