@@ -5,6 +5,7 @@ Partial Public Class Form1
     Dim mknavtypeid, mknavid, mknavreid, mktypeid, mknavstyle As String
     Dim mkctext, mkcrow, mkctype, mklist, mkp As String
     Dim mkindex, mkpre, mkpageno, mknext, mkend, mkoption, mkinfo, mklistsize As String
+    Dim mktagrow, mktagsort, mktaggetall As String
 
     ''' <summary>
     ''' Each RadioButton handler replaces the whole of RichTextBox1 with one fixed piece of text.
@@ -73,7 +74,7 @@ Partial Public Class Form1
    
     End Sub
 
-    Private Sub VIP培训ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VIP培训ToolStripMenuItem.Click
+    Private Sub VIP培训ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VIP培训ToolStripMenuItem.Click, Label22.Click
         ' Shell starts explorer with the address as its argument and returns without waiting.
         ' Shell throws FileNotFoundException when the program cannot be found, and nothing here
         ' catches it.
@@ -467,11 +468,11 @@ Partial Public Class Form1
         RichTextBox1.Text = "<a href= " & Chr(&H22) & "{dede:global name='cfg_phpurl'/}/stow.php?aid={dede:field.id/}" & Chr(&H22) & ">收藏</a>"
     End Sub
 
-    Private Sub RadioButton101_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton101_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton85.CheckedChanged
         RichTextBox1.Text = "[field:tag /]"
     End Sub
 
-    Private Sub RadioButton100_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton100_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton86.CheckedChanged
         RichTextBox1.Text = "[field:link/]"
     End Sub
 
@@ -794,4 +795,179 @@ Partial Public Class Form1
     End Sub
 
    
+    Private Sub RadioButton87_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton87.CheckedChanged
+        RichTextBox1.Text = "{/dede:tag}"
+    End Sub
+
+    Private Sub RadioButton93_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton93.CheckedChanged
+        RichTextBox1.Text = "{dede:tag sort='new' getall='0'}<a href='[field:link/]'>[field:tag /]</a> {/dede:tag}"
+    End Sub
+
+    Private Sub RadioButton88_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton88.CheckedChanged
+        RichTextBox1.Text = "[field:arcurl/]"
+    End Sub
+
+    Private Sub RadioButton89_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton89.CheckedChanged
+        RichTextBox1.Text = "[field:litpic/]"
+    End Sub
+
+    Private Sub RadioButton90_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton90.CheckedChanged
+        RichTextBox1.Text = "[field:title/]"
+    End Sub
+
+    Private Sub RadioButton109_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton109.CheckedChanged
+        RichTextBox1.Text = "{dede:datalist}"
+    End Sub
+
+    Private Sub RadioButton108_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton108.CheckedChanged
+        RichTextBox1.Text = "{/dede:datalist}"
+    End Sub
+
+    Private Sub RadioButton107_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton107.CheckedChanged
+        RichTextBox1.Text = "{dede:pagelist listsize='5'/}"
+    End Sub
+
+    Private Sub RadioButton101_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton101.CheckedChanged
+        RichTextBox1.Text = "[field:uname/]"
+    End Sub
+
+    Private Sub RadioButton100_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton100.CheckedChanged
+        RichTextBox1.Text = "[field:dtime function=" & Chr(&H22) & "MyDate('Y-m-d H:i',@me)" & Chr(&H22) & "/]"
+    End Sub
+
+    Private Sub RadioButton94_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton94.CheckedChanged
+        RichTextBox1.Text = "[field:title/]"
+    End Sub
+
+    Private Sub RadioButton92_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton92.CheckedChanged
+        RichTextBox1.Text = "[field:face/]"
+    End Sub
+
+    Private Sub RadioButton91_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton91.CheckedChanged
+        RichTextBox1.Text = "[field:ip/]"
+    End Sub
+
+    Private Sub RadioButton103_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton103.CheckedChanged
+        RichTextBox1.Text = "[field:homepage/]"
+    End Sub
+
+    Private Sub RadioButton104_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton104.CheckedChanged
+        RichTextBox1.Text = "[field:email/]"
+    End Sub
+
+    Private Sub RadioButton105_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton105.CheckedChanged
+        RichTextBox1.Text = "[field:msg/]"
+    End Sub
+
+    Private Sub RadioButton106_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton106.CheckedChanged
+        RichTextBox1.Text = "[field:qq/]"
+    End Sub
+
+    Private Sub RadioButton120_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton120.CheckedChanged
+        RichTextBox1.Text = "{dede:global name='g_isadmin'/}"
+    End Sub
+
+    Private Sub RadioButton124_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton124.CheckedChanged
+        RichTextBox1.Text = "guestbook.php?action=admin&job=delete&id=[field:id/]"
+    End Sub
+
+    Private Sub RadioButton125_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton125.CheckedChanged
+        RichTextBox1.Text = "guestbook.php?action=admin&id=[field:id/]"
+    End Sub
+
+    Private Sub RadioButton116_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton116.CheckedChanged
+        RichTextBox1.Text = "<script language=" & Chr(&H22) & "javascript" & Chr(&H22) & " type=" & Chr(&H22) & "text/javascript" & Chr(&H22) & " src=" & Chr(&H22) & "{dede:global.cfg_cmsurl/}/include/dedeajax2.js" & Chr(&H22) & "></script>"
+    End Sub
+
+    Private Sub RadioButton117_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton117.CheckedChanged
+        RichTextBox1.Text = "[field:arctitle/]"
+    End Sub
+
+    Private Sub RadioButton119_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton119.CheckedChanged
+        RichTextBox1.Text = "[field:arcurl/]"
+    End Sub
+
+    Private Sub RadioButton113_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton113.CheckedChanged
+        RichTextBox1.Text = "[field:username/]"
+    End Sub
+
+    Private Sub RadioButton115_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton115.CheckedChanged
+        RichTextBox1.Text = "[field:mface/]"
+    End Sub
+
+    Private Sub RadioButton114_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton114.CheckedChanged
+        RichTextBox1.Text = "{dede:global.cfg_memberurl/}/index.php?uid=[field:username/]"
+    End Sub
+
+    Private Sub RadioButton110_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton110.CheckedChanged
+        RichTextBox1.Text = "[field:face/]"
+    End Sub
+
+    Private Sub RadioButton118_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton118.CheckedChanged
+        RichTextBox1.Text = "[field:ftype/]"
+    End Sub
+
+    Private Sub RadioButton111_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton111.CheckedChanged
+        RichTextBox1.Text = "[field:msg/]"
+    End Sub
+
+    Private Sub RadioButton112_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton112.CheckedChanged
+        RichTextBox1.Text = "[field:dtime function=" & Chr(&H22) & "MyDate('Y-m-d H:i',@me)" & Chr(&H22) & "/]"
+    End Sub
+
+    Private Sub RadioButton121_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton121.CheckedChanged
+        RichTextBox1.Text = "javascript:quoteCommet([field:id/]);"
+    End Sub
+
+    Private Sub RadioButton123_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton123.CheckedChanged
+        RichTextBox1.Text = "[field:good/]"
+    End Sub
+
+    Private Sub RadioButton122_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton122.CheckedChanged
+        RichTextBox1.Text = "[field:bad/]"
+    End Sub
+
+    Private Sub RadioButton102_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton102.CheckedChanged
+        RichTextBox1.Text = "{dede:pagelist listsize='5'/}"
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        If TextBox22.Text = Nothing Then
+            mktagrow = Nothing
+        ElseIf TextBox22.Text <> Nothing Then
+            mktagrow = "row='" & TextBox22.Text & "'"
+        End If
+        If ComboBox1.Text = Nothing Then
+            mktagsort = Nothing
+        ElseIf ComboBox1.Text <> Nothing Then
+            mktagsort = "sort='" & ComboBox1.Text & "'"
+        End If
+        If ComboBox2.Text = Nothing Then
+            mktaggetall = Nothing
+        ElseIf ComboBox2.Text <> Nothing Then
+            mktaggetall = "getall='" & ComboBox2.Text & "'"
+        End If
+        RichTextBox1.Text = "{dede:tag " & mktagrow & " " & mktagsort & " " & mktaggetall & "}"
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        lunbo1.Show()
+    End Sub
+
+    Private Sub DedecmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DedecmsToolStripMenuItem.Click
+        Shell("explorer http://www.dedecms.example", vbMinimizedFocus)
+    End Sub
+
+    Private Sub 软件官网ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 软件官网ToolStripMenuItem.Click, ToolStripStatusLabel1.Click
+        Shell("explorer http://www.quatarex.example", vbMinimizedFocus)
+    End Sub
+
+    Private Sub 意见反馈ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 意见反馈ToolStripMenuItem.Click
+        Shell("explorer http://www.quatarex.example/plus/guestbook.php", vbMinimizedFocus)
+    End Sub
+
+    Private Sub 软件帮助ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 软件帮助ToolStripMenuItem.Click
+        MsgBox("在各标签页中选择要用的标签，或填写好各项后点击""生成标签""，再点击""复制标签""即可复制生成的标签。", MsgBoxStyle.OkOnly, "Monkey提示")
+    End Sub
+
 End Class

@@ -7,10 +7,6 @@ Public Class MainWindowTests
         CloseAll()
     End Sub
 
-    Private Function Named(ByVal name As String) As Object
-        Return GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
-    End Function
-
     <Fact>
     Public Sub StartOpensTheMainWindowWithItsSixTabs()
         CloseAll()
@@ -29,8 +25,20 @@ Public Class MainWindowTests
     <InlineData("RadioButton8", "{dede:field.pubdate function=""GetDateMk('@me')""/}")>
     <InlineData("RadioButton80", "{dede:include filename=""head.htm""/}")>
     <InlineData("RadioButton73", "[field:stime/]")>
+    <InlineData("RadioButton85", "[field:tag /]")>
+    <InlineData("RadioButton87", "{/dede:tag}")>
+    <InlineData("RadioButton93", "{dede:tag sort='new' getall='0'}<a href='[field:link/]'>[field:tag /]</a> {/dede:tag}")>
+    <InlineData("RadioButton88", "[field:arcurl/]")>
+    <InlineData("RadioButton89", "[field:litpic/]")>
+    <InlineData("RadioButton109", "{dede:datalist}")>
+    <InlineData("RadioButton101", "[field:uname/]")>
+    <InlineData("RadioButton92", "[field:face/]")>
+    <InlineData("RadioButton125", "guestbook.php?action=admin&id=[field:id/]")>
+    <InlineData("RadioButton116", "<script language=""javascript"" type=""text/javascript"" src=""{dede:global.cfg_cmsurl/}/include/dedeajax2.js""></script>")>
+    <InlineData("RadioButton114", "{dede:global.cfg_memberurl/}/index.php?uid=[field:username/]")>
+    <InlineData("RadioButton112", "[field:dtime function=""MyDate('Y-m-d H:i',@me)""/]")>
     Public Sub FixedTagRadioButtonWritesItsTag(ByVal button As String, ByVal tag As String)
-        Press(main, Named(button))
+        Press(main, Part(main, button))
         Assert.Equal(tag, main.RichTextBox1.Text)
     End Sub
 
@@ -82,6 +90,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TagBuilderJoinsRowSortAndGetall()
+        main.TextBox22.Text = "30"
+        main.ComboBox1.Text = "new"
+        main.ComboBox2.Text = "1"
+        Press(main, main.Button20)
+        Assert.Equal("{dede:tag row='30' sort='new' getall='1'}", main.RichTextBox1.Text)
+        Press(main, main.Button12)
+        Press(main, main.Button20)
+        Assert.Equal("{dede:tag   }", main.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
     Public Sub CopyPutsTheTagOnTheClipboard()
         Press(main, main.RadioButton73)
         Assert.Equal({"Monkey提示"}, Answering(Sub() Press(main, main.Button1)))
@@ -116,8 +136,9 @@ Public Class MainWindowTests
     <InlineData("Button10", "分页符效果图")>
     <InlineData("Button15", "文章列表页效果展示")>
     <InlineData("Button16", "软件列表页效果展示")>
+    <InlineData("Button21", "lunbo1")>
     Public Sub ButtonOpensItsWindow(ByVal button As String, ByVal title As String)
-        Press(main, Named(button))
+        Press(main, Part(main, button))
         Assert.Equal(title, OtherWindows().Single().Text)
     End Sub
 
@@ -127,8 +148,30 @@ Public Class MainWindowTests
     <InlineData("Qq交流群ToolStripMenuItem", "qq交流群")>
     <InlineData("软件升级ToolStripMenuItem", "软件升级")>
     Public Sub MenuOpensItsWindow(ByVal item As String, ByVal title As String)
-        Named(item).PerformClick()
+        Part(main, item).PerformClick()
         Assert.Equal(title, OtherWindows().Single().Text)
+    End Sub
+
+    <Fact>
+    Public Sub HelpShowsItsMessage()
+        Assert.Equal({"Monkey提示"}, Answering(Sub() main.软件帮助ToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Theory>
+    <InlineData("DedecmsToolStripMenuItem", "http://www.dedecms.example")>
+    <InlineData("软件官网ToolStripMenuItem", "http://www.quatarex.example")>
+    <InlineData("ToolStripStatusLabel1", "http://www.quatarex.example")>
+    <InlineData("意见反馈ToolStripMenuItem", "http://www.quatarex.example/plus/guestbook.php")>
+    <InlineData("Label22", "http://www.webtools.example/vip.html")>
+    Public Sub LinkHandsItsAddressToExplorer(ByVal link As String, ByVal address As String)
+        Dim item As Object = Part(main, link)
+        Assert.Equal(address, Explored(Sub()
+                                           If TypeOf item Is ToolStripItem Then
+                                               item.PerformClick()
+                                           Else
+                                               GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+                                           End If
+                                       End Sub))
     End Sub
 
     <Fact>

@@ -21,7 +21,11 @@ Friend Module Ui
         CObj(control).PerformClick()
     End Sub
 
-    ''' <summary>Every open window other than Form1, by its title.</summary>
+    Function Part(ByVal main As Form1, ByVal name As String) As Object
+        Return GetType(Form1).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
+    End Function
+
+    ''' <summary>Every open window other than Form1.</summary>
     Function OtherWindows() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(w) Not TypeOf w Is Form1).ToList()
     End Function
@@ -53,5 +57,29 @@ Friend Module Ui
             closer.Dispose()
         End Try
         Return titles
+    End Function
+
+    ''' <summary>
+    ''' Runs a step with a recording explorer first on PATH and returns what it was handed.
+    ''' </summary>
+    Function Explored(ByVal stepTaken As Action) As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        Dim record As String = IO.Path.Combine(folder, "handed")
+        Dim script As String = IO.Path.Combine(folder, "explorer")
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$*"" > " & record & ".part && mv " & record & ".part " & record & vbLf)
+        Process.Start("chmod", "+x " & script).WaitForExit()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & IO.Path.PathSeparator & path)
+        Try
+            stepTaken()
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        While Not IO.File.Exists(record) AndAlso waited.Elapsed.TotalSeconds < 10
+            Threading.Thread.Sleep(50)
+        End While
+        Return If(IO.File.Exists(record), IO.File.ReadAllText(record).Trim(), Nothing)
     End Function
 End Module
