@@ -52,7 +52,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton27.CheckedChanged
-        RichTextBox1.Text = "{dede:field.description}"
+        RichTextBox1.Text = "{dede:field.description/}"
     End Sub
 
     Private Sub 退出程序ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出程序ToolStripMenuItem.Click
@@ -690,7 +690,7 @@ Partial Public Class Form1
 
   
     Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
-        RichTextBox1.Text = "<script src=" & Chr(&H22) & "{dede:field name='phpurl'/}/count.php?view=yes&aid={dede:field name='id'/}&mid={dede:field name='mid'/}" & Chr(&H22) & "type='text/javascript' language=" & Chr(&H22) & "javascript" & Chr(&H22) & "></script>"
+        RichTextBox1.Text = "<script src=" & Chr(&H22) & "{dede:field name='phpurl'/}/count.php?view=yes&aid={dede:field name='id'/}&mid={dede:field name='mid'/}" & Chr(&H22) & " type='text/javascript' language=" & Chr(&H22) & "javascript" & Chr(&H22) & "></script>"
     End Sub
 
     Private Sub RadioButton18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton18.CheckedChanged

@@ -364,7 +364,7 @@ Partial Class Form1
         '
         Me.学习视频ToolStripMenuItem.Image = CType(resources.GetObject("学习视频ToolStripMenuItem.Image"), System.Drawing.Image)
         Me.学习视频ToolStripMenuItem.Name = "学习视频ToolStripMenuItem"
-        Me.学习视频ToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.学习视频ToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
         Me.学习视频ToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
         Me.学习视频ToolStripMenuItem.Text = "学习视频"
         '

@@ -153,6 +153,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub CtrlXInTheTagBoxIsLeftToTheBoxToCut()
+        Dim key As Message = Message.Create(main.RichTextBox1.Handle, &H100, New IntPtr(Keys.X), IntPtr.Zero)
+        Dim taken As Boolean = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.RichTextBox1, {key, Keys.Control Or Keys.X})
+        Assert.False(taken)
+        Assert.Empty(OtherWindows())
+    End Sub
+
+    <Fact>
     Public Sub HelpShowsItsMessage()
         Assert.Equal({"Monkey提示"}, Answering(Sub() main.软件帮助ToolStripMenuItem.PerformClick()))
     End Sub
