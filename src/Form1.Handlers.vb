@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Dim mk1row, mk2title, mk3id, mk4len, mk5pid, mk6picw, mk7pich, mk8day, mk9diy, mk10oder As String
-    Dim mknavtypeid, mknavid, mknavreid, mktypeid, mknavstyle As String
+    Dim mknavrow, mknavreid, mknavtype, mktypeid, mknavstyle As String
     Dim mkctext, mkcrow, mkctype, mklist, mkp As String
     Dim mkindex, mkpre, mkpageno, mknext, mkend, mkoption, mkinfo, mklistsize As String
     Dim mktagrow, mktagsort, mktaggetall As String
@@ -245,26 +245,25 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Builds the opening channel tag. The variable names do not match what they hold. mknavtypeid
-    ''' carries row from TextBox12, mknavid carries reid from TextBox14, and mknavreid carries type
-    ''' from TextBox15. Only mktypeid carries typeid.
+    ''' Builds the opening channel tag: row from TextBox12, reid from TextBox14, type from TextBox15
+    ''' and typeid from TextBox21.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         If TextBox12.Text = Nothing Then
-            mknavtypeid = Nothing
+            mknavrow = Nothing
         ElseIf TextBox12.Text <> Nothing Then
-            mknavtypeid = "row='" & TextBox12.Text & "'"
+            mknavrow = "row='" & TextBox12.Text & "'"
         End If
         If TextBox14.Text = Nothing Then
-            mknavid = Nothing
+            mknavreid = Nothing
         ElseIf TextBox14.Text <> Nothing Then
-            mknavid = "reid='" & TextBox14.Text & "'"
+            mknavreid = "reid='" & TextBox14.Text & "'"
         End If
         If TextBox15.Text = Nothing Then
-            mknavreid = Nothing
+            mknavtype = Nothing
         ElseIf TextBox15.Text <> Nothing Then
-            mknavreid = "type ='" & TextBox15.Text & "'"
+            mknavtype = "type ='" & TextBox15.Text & "'"
         End If
         If TextBox21.Text = Nothing Then
             mktypeid = Nothing
@@ -284,7 +283,7 @@ Partial Public Class Form1
         End If
         ' With every input empty the result is "{dede:channel" followed by seven spaces and "}".
         ' The tag is left open; RadioButton54 writes "{/dede:channel}".
-        RichTextBox1.Text = "{dede:channel " & mknavtypeid & " " & mknavid & " " & mknavreid & " " & mktypeid & "  " & mknavstyle & " }"
+        RichTextBox1.Text = "{dede:channel " & mknavrow & " " & mknavreid & " " & mknavtype & " " & mktypeid & "  " & mknavstyle & " }"
 
     End Sub
 
@@ -468,11 +467,11 @@ Partial Public Class Form1
         RichTextBox1.Text = "<a href= " & Chr(&H22) & "{dede:global name='cfg_phpurl'/}/stow.php?aid={dede:field.id/}" & Chr(&H22) & ">收藏</a>"
     End Sub
 
-    Private Sub RadioButton101_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton85.CheckedChanged
+    Private Sub RadioButton85_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton85.CheckedChanged
         RichTextBox1.Text = "[field:tag /]"
     End Sub
 
-    Private Sub RadioButton100_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton86.CheckedChanged
+    Private Sub RadioButton86_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton86.CheckedChanged
         RichTextBox1.Text = "[field:link/]"
     End Sub
 

@@ -64,7 +64,7 @@ Partial Public Class Form1
         RichTextBox1.Text = "{dede:global.cfg_beian/}"
     End Sub
 
-    Private Sub RadioButton55_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStrip1.VisibleChanged
+    Private Sub MenuStrip1_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStrip1.VisibleChanged
 
     End Sub
 
