@@ -279,7 +279,7 @@ Partial Public Class Form1
             ' The currentstyle value is wrapped in double quotes, so the single quotes in the HTML
             ' inside it do not end it. ~typelink~ and ~typename~ are written literally; this tool
             ' does not replace them.
-            mknavstyle = "currentstyle=" & Chr(&H22) & "<li><a href='~typelink~' class='thisclass'>~typename~</a> </li>" & Chr(&H22)
+            mknavstyle = "currentstyle=""<li><a href='~typelink~' class='thisclass'>~typename~</a> </li>"""
         End If
         ' With every input empty the result is "{dede:channel" followed by seven spaces and "}".
         ' The tag is left open; RadioButton54 writes "{/dede:channel}".
@@ -306,10 +306,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton61_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton61.CheckedChanged
-        ' Chr(&H22) supplies the double quotes around the function attribute, giving
-        ' [field:pubdate function="MyDate('m-d',@me)"/]. This lets the single quotes inside MyDate
+        ' The function attribute is wrapped in double quotes, so the single quotes inside MyDate
         ' stand as they are.
-        RichTextBox1.Text = "[field:pubdate function=" & Chr(&H22) & "MyDate('m-d',@me)" & Chr(&H22) & "/]"
+        RichTextBox1.Text = "[field:pubdate function=""MyDate('m-d',@me)""/]"
     End Sub
 
     Private Sub RadioButton63_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton63.CheckedChanged
@@ -330,7 +329,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton53_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton53.CheckedChanged
         ' The space before "/]" is part of the output text.
-        RichTextBox1.Text = "[field:pubdate function=" & Chr(&H22) & "GetDateTimeMK(@me)" & Chr(&H22) & " /]"
+        RichTextBox1.Text = "[field:pubdate function=""GetDateTimeMK(@me)"" /]"
     End Sub
 
     Private Sub RadioButton51_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton51.CheckedChanged
@@ -348,7 +347,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton48_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        RichTextBox1.Text = "[field:pubdate function=" & Chr(&H22) & "GetDateTimeMK(@me)" & Chr(&H22) & " /]"
+        RichTextBox1.Text = "[field:pubdate function=""GetDateTimeMK(@me)"" /]"
     End Sub
 
     Private Sub RadioButton47_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton47.CheckedChanged
@@ -446,9 +445,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton66_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton66.CheckedChanged
-        ' Chr(&H27) is the single quote. The result is javascript:ChangePic('[field:imgsrc/]',
-        ' '#bigpicimg');
-        RichTextBox1.Text = "javascript:ChangePic(" & Chr(&H27) & "[field:imgsrc/]" & Chr(&H27) & ", " & Chr(&H27) & "#bigpicimg" & Chr(&H27) & ");"
+        RichTextBox1.Text = "javascript:ChangePic('[field:imgsrc/]', '#bigpicimg');"
     End Sub
 
     Private Sub RadioButton64_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton64.CheckedChanged
@@ -456,15 +453,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton76.CheckedChanged
-        ' Produces the same text as RadioButton57's handler, built from Chr(&H27) instead of
-        ' literal single quotes.
-        RichTextBox1.Text = "{dede:field name=" & Chr(&H27) & "image" & Chr(&H27) & "/}"
+        ' Produces the same text as RadioButton57's handler.
+        RichTextBox1.Text = "{dede:field name='image'/}"
     End Sub
 
     Private Sub RadioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton19.CheckedChanged
         ' The href value is wrapped in double quotes, so the single quotes inside the nested tags
         ' do not end it. A space is kept after "href=".
-        RichTextBox1.Text = "<a href= " & Chr(&H22) & "{dede:global name='cfg_phpurl'/}/stow.php?aid={dede:field.id/}" & Chr(&H22) & ">收藏</a>"
+        RichTextBox1.Text = "<a href= ""{dede:global name='cfg_phpurl'/}/stow.php?aid={dede:field.id/}"">收藏</a>"
     End Sub
 
     Private Sub RadioButton85_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton85.CheckedChanged
@@ -492,7 +488,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton77_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        RichTextBox1.Text = "[field:pubdate function=" & Chr(&H22) & "GetDateTimeMK(@me)" & Chr(&H22) & "/]"
+        RichTextBox1.Text = "[field:pubdate function=""GetDateTimeMK(@me)""/]"
 
     End Sub
 
@@ -672,32 +668,31 @@ Partial Public Class Form1
         If TextBox7.Text = "" Then
             mklistsize = Nothing
         ElseIf TextBox7.Text <> "" Then
-            ' Chr(&H22) is the double quote, so listsize is written in double quotes, unlike the
-            ' single-quoted attributes from Button3.
-            mklistsize = "listsize=" & Chr(&H22) & TextBox7.Text & Chr(&H22)
+            ' listsize is written in double quotes, unlike the single-quoted attributes from Button3.
+            mklistsize = "listsize=""" & TextBox7.Text & """"
         End If
         ' When TextBox7 is empty, a lone space remains before "/}".
-        RichTextBox1.Text = "{dede:pagelist listitem=" & Chr(&H22) & mkindex & mkpre & mkpageno & mknext & mkend & mkoption & mkinfo & Chr(&H22) & " " & mklistsize & "/}"
+        RichTextBox1.Text = "{dede:pagelist listitem=""" & mkindex & mkpre & mkpageno & mknext & mkend & mkoption & mkinfo & """ " & mklistsize & "/}"
 
     End Sub
 
     Private Sub RadioButton50_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub RadioButton25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton25.CheckedChanged
-        RichTextBox1.Text = "{dede:field.pubdate function=" & Chr(&H22) & "MyDate('Y-m-d H:i',@me)" & Chr(&H22) & "/}"
+        RichTextBox1.Text = "{dede:field.pubdate function=""MyDate('Y-m-d H:i',@me)""/}"
     End Sub
 
   
     Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
-        RichTextBox1.Text = "<script src=" & Chr(&H22) & "{dede:field name='phpurl'/}/count.php?view=yes&aid={dede:field name='id'/}&mid={dede:field name='mid'/}" & Chr(&H22) & " type='text/javascript' language=" & Chr(&H22) & "javascript" & Chr(&H22) & "></script>"
+        RichTextBox1.Text = "<script src=""{dede:field name='phpurl'/}/count.php?view=yes&aid={dede:field name='id'/}&mid={dede:field name='mid'/}"" type='text/javascript' language=""javascript""></script>"
     End Sub
 
     Private Sub RadioButton18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton18.CheckedChanged
-        RichTextBox1.Text = "<a href= " & Chr(&H22) & "{dede:global name='cfg_phpurl'/}/erraddsave.php?aid={dede:field.id/}&title={dede:field.title/}" & Chr(&H22) & ">挑错</a>"
+        RichTextBox1.Text = "<a href= ""{dede:global name='cfg_phpurl'/}/erraddsave.php?aid={dede:field.id/}&title={dede:field.title/}"">挑错</a>"
     End Sub
 
     Private Sub RadioButton17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton17.CheckedChanged
-        RichTextBox1.Text = "<a href= " & Chr(&H22) & "{dede:global name='cfg_phpurl'/}/recommend.php?aid={dede:field.id/}" & Chr(&H22) & ">推荐</a>"
+        RichTextBox1.Text = "<a href= ""{dede:global name='cfg_phpurl'/}/recommend.php?aid={dede:field.id/}"">推荐</a>"
     End Sub
 
     Private Sub RadioButton16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton16.CheckedChanged
@@ -768,7 +763,7 @@ Partial Public Class Form1
         If TextBox13.Text = "" Then
             mkp = ""
         ElseIf TextBox13.Text <> "" Then
-            mkp = "perpage=" & Chr(&H27) & TextBox13.Text & Chr(&H27)
+            mkp = "perpage='" & TextBox13.Text & "'"
         End If
         RichTextBox1.Text = "{dede:list " & mkp & "}"
     End Sub
@@ -790,7 +785,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton80_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton80.CheckedChanged
-        RichTextBox1.Text = "{dede:include filename=" & Chr(&H22) & "head.htm" & Chr(&H22) & "/}"
+        RichTextBox1.Text = "{dede:include filename=""head.htm""/}"
     End Sub
 
    
@@ -831,7 +826,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton100_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton100.CheckedChanged
-        RichTextBox1.Text = "[field:dtime function=" & Chr(&H22) & "MyDate('Y-m-d H:i',@me)" & Chr(&H22) & "/]"
+        RichTextBox1.Text = "[field:dtime function=""MyDate('Y-m-d H:i',@me)""/]"
     End Sub
 
     Private Sub RadioButton94_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton94.CheckedChanged
@@ -875,7 +870,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton116_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton116.CheckedChanged
-        RichTextBox1.Text = "<script language=" & Chr(&H22) & "javascript" & Chr(&H22) & " type=" & Chr(&H22) & "text/javascript" & Chr(&H22) & " src=" & Chr(&H22) & "{dede:global.cfg_cmsurl/}/include/dedeajax2.js" & Chr(&H22) & "></script>"
+        RichTextBox1.Text = "<script language=""javascript"" type=""text/javascript"" src=""{dede:global.cfg_cmsurl/}/include/dedeajax2.js""></script>"
     End Sub
 
     Private Sub RadioButton117_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton117.CheckedChanged
@@ -911,7 +906,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton112_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton112.CheckedChanged
-        RichTextBox1.Text = "[field:dtime function=" & Chr(&H22) & "MyDate('Y-m-d H:i',@me)" & Chr(&H22) & "/]"
+        RichTextBox1.Text = "[field:dtime function=""MyDate('Y-m-d H:i',@me)""/]"
     End Sub
 
     Private Sub RadioButton121_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton121.CheckedChanged
